@@ -53,6 +53,7 @@ Public Class frmTemplater
             newtext = Replace(newtext, "from", "FROM")
             newtext = Replace(newtext, "where", "WHERE")
             newtext = Replace(newtext, "and", "AND")
+            newtext = Replace(newtext, "order by", "ORDER BY")
             newtext = Replace(newtext, "or", "OR")
             newtext = Replace(newtext, "inner join", "INNER JOIN")
             newtext = Replace(newtext, "left join", "LEFT JOIN")
@@ -65,7 +66,6 @@ Public Class frmTemplater
             newtext = Replace(newtext, "update", "UPDATE")
             newtext = Replace(newtext, "set", "SET")
             newtext = Replace(newtext, "values", "VALUES")
-            newtext = Replace(newtext, "order by", "ORDER BY")
             newtext = Replace(newtext, "group by", "GROUP BY")
         End If
 
