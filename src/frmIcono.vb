@@ -47,7 +47,7 @@ Public Class frmIcono
         Dim fich As Integer
         s = FindWindowLike(hWnds, 0, "*Microsoft Visual Basic*", "*")
 
-        For af = 0 To s
+        For af = 1 To s
             fich = 23
             sdwnd = Space(255)
             modFormIcon.GetWindowText(hWnds(af), sdwnd, 255)

@@ -17,7 +17,7 @@ Module modFormIcon
     Public Const GW_HWNDNEXT = 2
     Public Const GW_CHILD = 5
 
-    Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As IntPtr, ByRef lParam As IntPtr) As IntPtr
+    Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
     Private Declare Function InvalidateRect Lib "user32" (ByVal hWnd As IntPtr, ByRef lpRect As IntPtr, ByVal bEraseBkgnd As Boolean) As Boolean
     Private Declare Auto Function GetWindow Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal uCmd As Integer) As IntPtr
     Private Declare Function GetDesktopWindow Lib "user32" () As IntPtr
