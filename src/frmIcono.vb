@@ -39,8 +39,8 @@ Public Class frmIcono
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        modFormIcon.SendMessage(Me.Handle, WM_SETICON, ICON_BIG, My.Resources.VBBOS1.Handle)
-        modFormIcon.SendMessage(Me.Handle, WM_SETICON, ICON_SMALL, My.Resources.VBBOS1.Handle)
+        modFormIcon.SendMessage(Me.Handle, WM_SETICON, ICON_BIG, iconlist(0).Handle)
+        modFormIcon.SendMessage(Me.Handle, WM_SETICON, ICON_SMALL, iconlist(0).Handle)
         Dim s As Long
         Dim sdwnd As String
         Dim af As Long

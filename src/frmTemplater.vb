@@ -49,24 +49,24 @@ Public Class frmTemplater
             ' Lower-cases the whole text first so keywords in any case will match. Identifiers and
             ' literals end up lower-case as well.
             newtext = LCase(newtext)
-            newtext = Replace(newtext, "select", "SELECT")
-            newtext = Replace(newtext, "from", "FROM")
-            newtext = Replace(newtext, "where", "WHERE")
-            newtext = Replace(newtext, "and", "AND")
-            newtext = Replace(newtext, "order by", "ORDER BY")
-            newtext = Replace(newtext, "or", "OR")
-            newtext = Replace(newtext, "inner join", "INNER JOIN")
-            newtext = Replace(newtext, "left join", "LEFT JOIN")
-            newtext = Replace(newtext, "right join", "RIGHT JOIN")
+            newtext = Regex.Replace(newtext, "\bselect\b", "SELECT")
+            newtext = Regex.Replace(newtext, "\bfrom\b", "FROM")
+            newtext = Regex.Replace(newtext, "\bwhere\b", "WHERE")
+            newtext = Regex.Replace(newtext, "\band\b", "AND")
+            newtext = Regex.Replace(newtext, "\border by\b", "ORDER BY")
+            newtext = Regex.Replace(newtext, "\bor\b", "OR")
+            newtext = Regex.Replace(newtext, "\binner join\b", "INNER JOIN")
+            newtext = Regex.Replace(newtext, "\bleft join\b", "LEFT JOIN")
+            newtext = Regex.Replace(newtext, "\bright join\b", "RIGHT JOIN")
             ' The specific joins come first. Replace is case-sensitive here, so joins already
             ' upper-cased are not matched again.
-            newtext = Replace(newtext, "join", "JOIN")
-            newtext = Replace(newtext, "insert", "INSERT")
-            newtext = Replace(newtext, "into", "INTO")
-            newtext = Replace(newtext, "update", "UPDATE")
-            newtext = Replace(newtext, "set", "SET")
-            newtext = Replace(newtext, "values", "VALUES")
-            newtext = Replace(newtext, "group by", "GROUP BY")
+            newtext = Regex.Replace(newtext, "\bjoin\b", "JOIN")
+            newtext = Regex.Replace(newtext, "\binsert\b", "INSERT")
+            newtext = Regex.Replace(newtext, "\binto\b", "INTO")
+            newtext = Regex.Replace(newtext, "\bupdate\b", "UPDATE")
+            newtext = Regex.Replace(newtext, "\bset\b", "SET")
+            newtext = Regex.Replace(newtext, "\bvalues\b", "VALUES")
+            newtext = Regex.Replace(newtext, "\bgroup by\b", "GROUP BY")
         End If
 
         newClip.Type = ClipBoardType.Text

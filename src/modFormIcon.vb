@@ -18,10 +18,10 @@ Module modFormIcon
     Public Const GW_CHILD = 5
 
     Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
-    Private Declare Function InvalidateRect Lib "user32" (ByVal hWnd As IntPtr, ByRef lpRect As IntPtr, ByVal bEraseBkgnd As Boolean) As Boolean
+    Private Declare Function InvalidateRect Lib "user32" (ByVal hWnd As IntPtr, ByVal lpRect As IntPtr, ByVal bEraseBkgnd As Boolean) As Boolean
     Private Declare Auto Function GetWindow Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal uCmd As Integer) As IntPtr
     Private Declare Function GetDesktopWindow Lib "user32" () As IntPtr
-    Private Declare Function GetWindowLW Lib "user32" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Long) As Long
+    Private Declare Function GetWindowLW Lib "user32" Alias "GetWindowLongA" (ByVal hWnd As IntPtr, ByVal nIndex As Integer) As Integer
     Private Declare Function GetParent Lib "user32" (ByVal hWnd As IntPtr) As IntPtr
     Private Declare Function GetClassName Lib "user32" Alias "GetClassNameA" (ByVal hwnd As IntPtr, ByVal lpClassName As String, ByVal nMaxCount As Integer) As Integer
     Public Declare Function GetWindowText Lib "user32" Alias "GetWindowTextA" (ByVal hwnd As IntPtr, ByVal lpString As String, ByVal cch As Integer) As Integer

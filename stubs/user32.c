@@ -70,7 +70,7 @@ intptr_t GetWindow(intptr_t hWnd, uint32_t uCmd) {
     return 0;
 }
 
-long GetWindowLongA(intptr_t hWnd, long nIndex) { return 0; }
+int GetWindowLongA(intptr_t hWnd, int nIndex) { return 0; }
 
 intptr_t GetParent(intptr_t hWnd) { return 0; }
 

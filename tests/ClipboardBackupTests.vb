@@ -32,6 +32,11 @@ Public Class ClipboardBackupTests
         back.Audio.CopyTo(sound)
         Assert.Equal(Wave(), sound.ToArray)
 
+        Clipboard.SetData("ClipBoardPlus.Tests", "own format")
+        back = RoundTrip()
+        Assert.Equal(ClipBoardType.Data, back.Type)
+        Assert.Equal("own format", Clipboard.GetData("ClipBoardPlus.Tests"))
+
         Dim unknown As modClipBoardBackup.ClipboardBackup
         Assert.True(SetBackup(unknown))
         Assert.False(Clipboard.ContainsText Or Clipboard.ContainsFileDropList Or Clipboard.ContainsAudio)

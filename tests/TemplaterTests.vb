@@ -23,6 +23,8 @@ Public Class TemplaterTests
         Assert.Equal("dim a as string,b as string" & vbCrLf, Template(form.Button4, "a b"))
         Assert.Equal("SELECT a FROM t WHERE x=1 AND y=2 ORDER BY a", _
                      Template(form.Button6, "select a from t where x=1 and y=2 order by a"))
+        Assert.Equal("SELECT color, brand FROM information WHERE reset = 1", _
+                     Template(form.Button6, "select color, brand from information where reset = 1"))
         form.Close()
     End Sub
 
