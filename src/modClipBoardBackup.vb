@@ -40,7 +40,7 @@ Public Module modClipBoardBackup
         ElseIf Clipboard.ContainsText Then
             backup.Text = Clipboard.GetText
             backup.Type = ClipBoardType.Text
-        ElseIf Clipboard.GetDataObject IsNot Nothing AndAlso Clipboard.GetDataObject.GetFormats.Length > 0 Then
+        ElseIf Clipboard.GetDataObject?.GetFormats.Length > 0 Then
             backup.Data = Clipboard.GetDataObject
             backup.Type = ClipBoardType.Data
         End If
