@@ -3,7 +3,7 @@ Public Class frmIcono
     ''' Slots are indexed by the number the tick handler computes. Each point-of-sale icon sits
     ''' exactly 10 above its base icon, and slots 6-9 and 16-19 stay empty.
     ''' </summary>
-    Dim iconlist As Icon() = New System.Drawing.Icon(30) {}
+    Dim iconlist(30) As Icon
     Dim hWnds() As IntPtr
     Private Sub frmIcono_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PictureBox1.Image = My.Resources.VBBOS1.ToBitmap

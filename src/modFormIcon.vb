@@ -57,9 +57,9 @@ Module modFormIcon
             lRet = FindWindowLike(hWndArray, hWndChild, WindowText, Classname)
             sStr = Space(255) : lRet = GetWindowText(hWndChild, sStr, 255)
             ' Cut the 255-space buffer to the length actually copied, so Like sees the exact text.
-            sStr = Left$(sStr, Fix(lRet))
+            sStr = Left$(sStr, lRet)
             sClass = Space(255) : lRet = GetClassName(hWndChild, sClass, 255)
-            sClass = Left$(sClass, Fix(lRet))
+            sClass = Left$(sClass, lRet)
             '-- Get the Window ID
             If GetParent(hWndChild) <> 0 Then lRet = GetWindowLW(hWndChild, GWL_ID) : sPar = CLng("&H" & Hex(lRet)) Else sPar = 0
             ' In a Like pattern "*" matches any text, so a class pattern of "*" accepts every
